@@ -1,0 +1,195 @@
+Public Class FormTests
+
+    Private Shared Function StartForm() As Global.X1_char.X1_char
+        Dim form As New Global.X1_char.X1_char()
+        form.Show()
+        Application.DoEvents()
+        Return form
+    End Function
+
+    Private Shared Sub TypeKeys(keys As String)
+        SendKeys.SendWait(keys)
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Sub ClickKeypad(form As Global.X1_char.X1_char, x As Integer, y As Integer)
+        GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+            .Invoke(form.picTenkey, {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
+    End Sub
+
+    Private Shared Function SaveAnswering(form As Global.X1_char.X1_char, answer As DialogResult) As String
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".bmp")
+        Dim timer As New Timer() With {.Interval = 500}
+        ' Mono's SendKeys types into the dialog but its Enter and Esc don't reach the dialog's
+        ' buttons, so the test presses them itself.
+        AddHandler timer.Tick, Sub()
+                                   timer.Stop()
+                                   Dim dialog = Windows.Forms.Form.ActiveForm
+                                   If answer = DialogResult.OK Then
+                                       SendKeys.SendWait(path)
+                                       dialog.AcceptButton.PerformClick()
+                                   Else
+                                       dialog.CancelButton.PerformClick()
+                                   End If
+                               End Sub
+        timer.Start()
+        form.btnSave.PerformClick()
+        timer.Dispose()
+        Return path
+    End Function
+
+    Private Shared Sub AssertPreviewWhite(preview As Bitmap)
+        For y = 0 To 31
+            For x = 0 To 31
+                Assert.Equal(Color.White.ToArgb(), preview.GetPixel(x, y).ToArgb())
+            Next
+        Next
+    End Sub
+
+    Private Shared Sub DrawSample(form As Global.X1_char.X1_char)
+        form.txtB.Text = "8000000000000001"
+        form.txtR.Text = "C000000000000000"
+        form.txtG.Text = "E000000000000000"
+        form.radPos21.Checked = True
+        form.btnConv.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub StartShowsWhitePreviewAndKeypad()
+        Dim form = StartForm()
+        Try
+            AssertPreviewWhite(form.picDisp.Image)
+            Assert.Equal(New Size(201, 251), form.picTenkey.Image.Size)
+        Finally
+            form.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ConvertDrawsEightColourDotsAtCheckedCell()
+        Dim form = StartForm()
+        Try
+            DrawSample(form)
+            Dim preview As Bitmap = form.picDisp.Image
+            Assert.Equal(Color.FromArgb(255, 255, 255).ToArgb(), preview.GetPixel(8, 16).ToArgb())
+            Assert.Equal(Color.FromArgb(255, 255, 0).ToArgb(), preview.GetPixel(9, 16).ToArgb())
+            Assert.Equal(Color.FromArgb(0, 255, 0).ToArgb(), preview.GetPixel(10, 16).ToArgb())
+            Assert.Equal(Color.FromArgb(0, 0, 0).ToArgb(), preview.GetPixel(11, 16).ToArgb())
+            Assert.Equal(Color.FromArgb(0, 0, 255).ToArgb(), preview.GetPixel(15, 23).ToArgb())
+            Assert.Equal(Color.White.ToArgb(), preview.GetPixel(7, 16).ToArgb())
+            Assert.Equal(Color.White.ToArgb(), preview.GetPixel(8, 24).ToArgb())
+        Finally
+            form.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ClearTurnsPreviewWhite()
+        Dim form = StartForm()
+        Try
+            DrawSample(form)
+            form.btnClear.PerformClick()
+            AssertPreviewWhite(form.picDisp.Image)
+        Finally
+            form.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SaveWritesPreviewAsBmp()
+        Dim form = StartForm()
+        Try
+            DrawSample(form)
+            Dim path = SaveAnswering(form, DialogResult.OK)
+            Using saved As New Bitmap(path)
+                Assert.Equal(Drawing.Imaging.ImageFormat.Bmp, saved.RawFormat)
+                Assert.Equal(Color.FromArgb(255, 255, 0).ToArgb(), saved.GetPixel(9, 16).ToArgb())
+                Assert.Equal(Color.FromArgb(0, 0, 255).ToArgb(), saved.GetPixel(15, 23).ToArgb())
+            End Using
+            IO.File.Delete(path)
+        Finally
+            form.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CancelInSaveDialogWritesNoFile()
+        Dim form = StartForm()
+        Try
+            Assert.False(IO.File.Exists(SaveAnswering(form, DialogResult.Cancel)))
+        Finally
+            form.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub HexTypingTakesHexAndMapsKeypadSigns()
+        Dim form = StartForm()
+        Try
+            form.txtB.Focus()
+            form.txtB.Text = ""
+            ' Shift+8 and Shift+= type * and +: Mono's SendKeys drops the shift of a plain * or +.
+            TypeKeys("09af/+8-+={ENTER}.g Z")
+            Assert.Equal("09AFABCDEF", form.txtB.Text)
+        Finally
+            form.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub UpAndDownMoveBetweenFieldsSelectingTheirText()
+        Dim form = StartForm()
+        Try
+            form.txtB.Focus()
+            TypeKeys("{DOWN}")
+            Assert.True(form.txtR.Focused)
+            Assert.Equal(form.txtR.Text, form.txtR.SelectedText)
+            TypeKeys("{DOWN}")
+            Assert.True(form.txtG.Focused)
+            TypeKeys("{DOWN}")
+            Assert.True(form.btnConv.Focused)
+            form.txtG.Focus()
+            TypeKeys("{UP}")
+            Assert.True(form.txtR.Focused)
+            TypeKeys("{UP}")
+            Assert.True(form.txtB.Focused)
+        Finally
+            form.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub KeypadAppendsDigitToFieldLastEntered()
+        Dim form = StartForm()
+        Try
+            form.txtG.Focus()
+            form.txtG.Text = ""
+            ClickKeypad(form, 75, 125)
+            ClickKeypad(form, 175, 240)
+            Assert.Equal("5E", form.txtG.Text)
+        Finally
+            form.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub RefusedInputChangesNothing()
+        Dim form = StartForm()
+        Try
+            form.txtR.Text = "F00000000000000"
+            form.btnConv.PerformClick()
+            AssertPreviewWhite(form.picDisp.Image)
+
+            form.txtR.Focus()
+            ClickKeypad(form, 25, 25)
+            Assert.Equal("F00000000000000", form.txtR.Text)
+
+            form.txtB.Focus()
+            ClickKeypad(form, 75, 125)
+            Assert.Equal(16, form.txtB.Text.Length)
+        Finally
+            form.Close()
+        End Try
+    End Sub
+
+End Class
