@@ -3,7 +3,11 @@ Public Class FormTests
     Private Shared Function StartForm() As Global.X1_char.X1_char
         Dim form As New Global.X1_char.X1_char()
         form.Show()
-        Application.DoEvents()
+        ' Typed keys go to the active window, which the window manager sets a moment later.
+        Dim shown = Date.Now
+        Do
+            Application.DoEvents()
+        Loop Until Windows.Forms.Form.ActiveForm Is form OrElse (Date.Now - shown).TotalSeconds > 5
         Return form
     End Function
 
@@ -23,8 +27,9 @@ Public Class FormTests
         ' Mono's SendKeys types into the dialog but its Enter and Esc don't reach the dialog's
         ' buttons, so the test presses them itself.
         AddHandler timer.Tick, Sub()
-                                   timer.Stop()
                                    Dim dialog = Windows.Forms.Form.ActiveForm
+                                   If dialog Is Nothing OrElse dialog Is form Then Return
+                                   timer.Stop()
                                    If answer = DialogResult.OK Then
                                        SendKeys.SendWait(path)
                                        dialog.AcceptButton.PerformClick()
