@@ -61,19 +61,15 @@ Public Class FormTests
 
     <Fact>
     Public Sub StartShowsWhitePreviewAndKeypad()
-        Dim form = StartForm()
-        Try
+        Using form = StartForm()
             AssertPreviewWhite(form.picDisp.Image)
             Assert.Equal(New Size(201, 251), form.picTenkey.Image.Size)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Public Sub ConvertDrawsEightColourDotsAtCheckedCell()
-        Dim form = StartForm()
-        Try
+        Using form = StartForm()
             DrawSample(form)
             Dim preview As Bitmap = form.picDisp.Image
             Assert.Equal(Color.FromArgb(255, 255, 255).ToArgb(), preview.GetPixel(8, 16).ToArgb())
@@ -83,27 +79,21 @@ Public Class FormTests
             Assert.Equal(Color.FromArgb(0, 0, 255).ToArgb(), preview.GetPixel(15, 23).ToArgb())
             Assert.Equal(Color.White.ToArgb(), preview.GetPixel(7, 16).ToArgb())
             Assert.Equal(Color.White.ToArgb(), preview.GetPixel(8, 24).ToArgb())
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Public Sub ClearTurnsPreviewWhite()
-        Dim form = StartForm()
-        Try
+        Using form = StartForm()
             DrawSample(form)
             form.btnClear.PerformClick()
             AssertPreviewWhite(form.picDisp.Image)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Public Sub SaveWritesPreviewAsBmp()
-        Dim form = StartForm()
-        Try
+        Using form = StartForm()
             DrawSample(form)
             Dim path = SaveAnswering(form, DialogResult.OK)
             Using saved As New Bitmap(path)
@@ -112,39 +102,30 @@ Public Class FormTests
                 Assert.Equal(Color.FromArgb(0, 0, 255).ToArgb(), saved.GetPixel(15, 23).ToArgb())
             End Using
             IO.File.Delete(path)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Public Sub CancelInSaveDialogWritesNoFile()
-        Dim form = StartForm()
-        Try
+        Using form = StartForm()
             Assert.False(IO.File.Exists(SaveAnswering(form, DialogResult.Cancel)))
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Public Sub HexTypingTakesHexAndMapsKeypadSigns()
-        Dim form = StartForm()
-        Try
+        Using form = StartForm()
             form.txtB.Focus()
             form.txtB.Text = ""
             ' Shift+8 and Shift+= type * and +: Mono's SendKeys drops the shift of a plain * or +.
             TypeKeys("09af/+8-+={ENTER}.g Z")
             Assert.Equal("09AFABCDEF", form.txtB.Text)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Public Sub UpAndDownMoveBetweenFieldsSelectingTheirText()
-        Dim form = StartForm()
-        Try
+        Using form = StartForm()
             form.txtB.Focus()
             TypeKeys("{DOWN}")
             Assert.True(form.txtR.Focused)
@@ -158,29 +139,23 @@ Public Class FormTests
             Assert.True(form.txtR.Focused)
             TypeKeys("{UP}")
             Assert.True(form.txtB.Focused)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Public Sub KeypadAppendsDigitToFieldLastEntered()
-        Dim form = StartForm()
-        Try
+        Using form = StartForm()
             form.txtG.Focus()
             form.txtG.Text = ""
             ClickKeypad(form, 75, 125)
             ClickKeypad(form, 175, 240)
             Assert.Equal("5E", form.txtG.Text)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Public Sub RefusedInputChangesNothing()
-        Dim form = StartForm()
-        Try
+        Using form = StartForm()
             form.txtR.Text = "F00000000000000"
             form.btnConv.PerformClick()
             AssertPreviewWhite(form.picDisp.Image)
@@ -192,9 +167,7 @@ Public Class FormTests
             form.txtB.Focus()
             ClickKeypad(form, 75, 125)
             Assert.Equal(16, form.txtB.Text.Length)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
 End Class
