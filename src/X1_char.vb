@@ -121,7 +121,7 @@ Public Class X1_char
         End Select
     End Sub
 
-    Private Sub txtB_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtB.KeyPress, txtG.KeyPress, txtR.KeyPress
+    Private Sub TextBoxKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtB.KeyPress, txtG.KeyPress, txtR.KeyPress
         Select Case e.KeyChar
             Case "0"c To "9"c, "A"c To "F"c, ControlChars.Back
             Case "a"c To "f"c : e.KeyChar = Chr(Asc(e.KeyChar) - 32)
@@ -136,7 +136,7 @@ Public Class X1_char
         End Select
     End Sub
 
-    Private Sub txtB_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtR.KeyUp, txtG.KeyUp, txtB.KeyUp
+    Private Sub TextBoxKeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtR.KeyUp, txtG.KeyUp, txtB.KeyUp
         Dim ctrl As TextBox = DirectCast(sender, TextBox)
         Select Case e.KeyCode
             Case Keys.Down : If (ctrl Is txtB) Then txtR.Focus() Else If ctrl Is txtR Then txtG.Focus() Else btnConv.Focus()
