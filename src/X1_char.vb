@@ -55,13 +55,13 @@ Public Class X1_char
 
         '//座標の選択
         Dim str As String = ""
-        For Each col As Control In Me.grpPos.Controls                           '*** 描画位置選択キー ***
+        For Each ctrl As Control In Me.grpPos.Controls                          '*** 描画位置選択キー ***
             ' Every control in grpPos must be a RadioButton or this cast throws; if none is
             ' checked, drawing starts at 0,0.
-            If CType(col, RadioButton).Checked Then
+            If CType(ctrl, RadioButton).Checked Then
                 ' Characters 6–7 of a name like "radPos21" give row then column, each times 8:
                 ' radPos21 draws at x=8, y=16 in the 32×32 preview.
-                str = col.Name.Substring(6, 2)
+                str = ctrl.Name.Substring(6, 2)
                 x1 = Val(str.Substring(1, 1)) * 8
                 y1 = Val(str.Substring(0, 1)) * 8
             End If
