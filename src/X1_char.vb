@@ -100,10 +100,8 @@ Public Class X1_char
 
     Private Sub btnSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSave.Click
         If Not (dlgSave.ShowDialog() = Windows.Forms.DialogResult.OK) Then Exit Sub
-        Dim filename As String = dlgSave.FileName
         'ビットマップを保存する
-        Dim img As Image = picDisp.Image
-        img.Save(filename, System.Drawing.Imaging.ImageFormat.Bmp)
+        picDisp.Image.Save(dlgSave.FileName, System.Drawing.Imaging.ImageFormat.Bmp)
     End Sub
 
     Private Sub TextBoxEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtR.Enter, txtG.Enter, txtB.Enter
@@ -145,12 +143,10 @@ Public Class X1_char
     End Sub
 
     Private Sub picTenkey_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picTenkey.MouseUp
-        '//マウスクリック座標
-        Dim pt2 As New Point(e.X, e.Y)
         '//座標のチェック
         Dim ch As String = ""
         For i As Integer = 0 To 15
-            If Tk(i).Contains(pt2) Then
+            If Tk(i).Contains(e.Location) Then
                 ' A click outside every key leaves ch empty, so nothing is appended.
                 ch = i.ToString("X")
                 Exit For
